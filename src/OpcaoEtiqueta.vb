@@ -30,7 +30,7 @@ Public Class OpcaoEtiqueta
 
     Public Function IsEmbedded() As Boolean Implements IOpcaoEtiqueta.IsEmbedded
         ' Every type other than "D" counts as built in.
-        Return CObj(mxTipo).Empty OrElse mxTipo <> "D"
+        Return mxTipo.Empty OrElse mxTipo <> "D"
     End Function
 
     Public Function IsPimaco() As Boolean Implements IOpcaoEtiqueta.IsPimaco
