@@ -11,8 +11,8 @@ Public Class OpcaoEtiqueta
     Public Property mxLinguagem As String Implements IOpcaoEtiqueta.mxLinguagem
         Set(value As String)
             ' Trimming here lets IsPimaco match values with surrounding spaces. Assigning
-            ' Nothing throws a NullReferenceException.
-            _mxLinguagem = value.Trim
+            ' Nothing keeps it Nothing.
+            _mxLinguagem = value?.Trim
         End Set
         Get
             Return _mxLinguagem
@@ -35,7 +35,8 @@ Public Class OpcaoEtiqueta
 
     Public Function IsPimaco() As Boolean Implements IOpcaoEtiqueta.IsPimaco
         ' Upper-casing makes the match ignore case. If mxLinguagem was never set, it is
-        ' Nothing and this call throws.
+        ' Nothing and not Pimaco.
+        If Me.mxLinguagem Is Nothing Then Return False
         Return Me.mxLinguagem.ToUpper = "PIMACO"
     End Function
 

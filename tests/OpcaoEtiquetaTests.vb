@@ -5,6 +5,9 @@ Public Class OpcaoEtiquetaTests
         Assert.True(opcao.IsPimaco)
         opcao.mxLinguagem = "ZPL"
         Assert.False(opcao.IsPimaco)
+        opcao.mxLinguagem = Nothing
+        Assert.False(opcao.IsPimaco)
+        Assert.False(New OpcaoEtiqueta().IsPimaco)
     End Sub
 
     <Fact>
